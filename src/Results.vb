@@ -46,8 +46,8 @@ Public Class Results
 
         Try
             Dim wnte As Integer
-            ' The string-to-Integer conversion throws on an empty or non-numeric week. The empty
-            ' Catch then leaves this box with its previous text.
+            ' The string-to-Integer conversion throws on an empty or non-numeric week. The Catch
+            ' then empties this box, so no date of an earlier marking is left in it.
             wnte = week
 
             ' "1.1." means 1 January whether the culture puts the day or the month first.
@@ -59,7 +59,7 @@ Public Class Results
             ' Date is converted to text in the current culture's short date format.
             t197x1.Text = d
         Catch ex As Exception
-
+            t197x1.Text = ""
         End Try
 
         Try
@@ -68,11 +68,11 @@ Public Class Results
 
             Dim d As Date = Date.Parse("1.1.197" & yr)
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
-            ' The last date is the following Sunday, e.g. 1998-03-08 for week 10 of 1998.
-            d = d.Date.AddDays(7)
+            ' The last date is the Saturday after it, e.g. 1998-03-07 for week 10 of 1998.
+            d = d.Date.AddDays(6)
             t197x2.Text = d
         Catch ex As Exception
-
+            t197x2.Text = ""
         End Try
 
         Try
@@ -83,7 +83,7 @@ Public Class Results
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
             t198x1.Text = d
         Catch ex As Exception
-
+            t198x1.Text = ""
         End Try
 
         Try
@@ -92,10 +92,10 @@ Public Class Results
 
             Dim d As Date = Date.Parse("1.1.198" & yr)
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
-            d = d.Date.AddDays(7)
+            d = d.Date.AddDays(6)
             t198x2.Text = d
         Catch ex As Exception
-
+            t198x2.Text = ""
         End Try
 
         Try
@@ -106,7 +106,7 @@ Public Class Results
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
             t199x1.Text = d
         Catch ex As Exception
-
+            t199x1.Text = ""
         End Try
 
         Try
@@ -115,10 +115,10 @@ Public Class Results
 
             Dim d As Date = Date.Parse("1.1.199" & yr)
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
-            d = d.Date.AddDays(7)
+            d = d.Date.AddDays(6)
             t199x2.Text = d
         Catch ex As Exception
-
+            t199x2.Text = ""
         End Try
 
         Try
@@ -129,7 +129,7 @@ Public Class Results
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
             t200x1.Text = d
         Catch ex As Exception
-
+            t200x1.Text = ""
         End Try
 
         Try
@@ -138,10 +138,10 @@ Public Class Results
 
             Dim d As Date = Date.Parse("1.1.200" & yr)
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
-            d = d.Date.AddDays(7)
+            d = d.Date.AddDays(6)
             t200x2.Text = d
         Catch ex As Exception
-
+            t200x2.Text = ""
         End Try
 
         Try
@@ -152,7 +152,7 @@ Public Class Results
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
             t201x1.Text = d
         Catch ex As Exception
-
+            t201x1.Text = ""
         End Try
 
         Try
@@ -161,10 +161,10 @@ Public Class Results
 
             Dim d As Date = Date.Parse("1.1.201" & yr)
             d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
-            d = d.Date.AddDays(7)
+            d = d.Date.AddDays(6)
             t201x2.Text = d
         Catch ex As Exception
-
+            t201x2.Text = ""
         End Try
 
         ' Codes must match exactly; anything not listed, including an empty code, shows "Unknown".
