@@ -45,17 +45,17 @@ Public Class Results
         fpo5.Text = "●   " & week & ". week of 201" & yr
 
         Try
-            Dim wnte As Integer
+            Dim weekNumber As Integer
             ' The string-to-Integer conversion throws on an empty or non-numeric week. The Catch
             ' then empties this box, so no date of an earlier marking is left in it.
-            wnte = week
+            weekNumber = week
 
             ' "1.1." means 1 January whether the culture puts the day or the month first.
             Dim d As Date = Date.Parse("1.1.197" & yr)
             ' Subtracting DayOfWeek steps back to the Sunday on or before 1 January, so week 1 may
             ' start in the prior year. Example: 1998-01-01 is a Thursday (4), so week 10 gives
             ' 7*9-4 = 59 days, Sunday 1998-03-01.
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             ' Date is converted to text in the current culture's short date format.
             t197x1.Text = d
         Catch ex As Exception
@@ -63,11 +63,11 @@ Public Class Results
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.197" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             ' The last date is the Saturday after it, e.g. 1998-03-07 for week 10 of 1998.
             d = d.Date.AddDays(6)
             t197x2.Text = d
@@ -76,22 +76,22 @@ Public Class Results
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.198" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             t198x1.Text = d
         Catch ex As Exception
             t198x1.Text = ""
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.198" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             d = d.Date.AddDays(6)
             t198x2.Text = d
         Catch ex As Exception
@@ -99,22 +99,22 @@ Public Class Results
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.199" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             t199x1.Text = d
         Catch ex As Exception
             t199x1.Text = ""
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.199" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             d = d.Date.AddDays(6)
             t199x2.Text = d
         Catch ex As Exception
@@ -122,22 +122,22 @@ Public Class Results
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.200" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             t200x1.Text = d
         Catch ex As Exception
             t200x1.Text = ""
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.200" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             d = d.Date.AddDays(6)
             t200x2.Text = d
         Catch ex As Exception
@@ -145,22 +145,22 @@ Public Class Results
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.201" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             t201x1.Text = d
         Catch ex As Exception
             t201x1.Text = ""
         End Try
 
         Try
-            Dim wnte As Integer
-            wnte = week
+            Dim weekNumber As Integer
+            weekNumber = week
 
             Dim d As Date = Date.Parse("1.1.201" & yr)
-            d = d.Date.AddDays((7 * (wnte - 1)) - d.DayOfWeek)
+            d = d.Date.AddDays((7 * (weekNumber - 1)) - d.DayOfWeek)
             d = d.Date.AddDays(6)
             t201x2.Text = d
         Catch ex As Exception
